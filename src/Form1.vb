@@ -10,7 +10,7 @@ Public Class Form1
 	End Sub
 
     Sub calc()
-        Dim si As Short = Val(InStr(TimeTxt.Text, ":"))
+        Dim si As Short = InStr(TimeTxt.Text, ":")
         Dim li As Long
         ' Val stops at the colon, so this reads only the minutes.
         Dim Mins As Short = Val(TimeTxt.Text)
@@ -33,7 +33,7 @@ Public Class Form1
     End Sub
 
     Private Sub TimeTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeTxt.TextChanged
-        Dim si As Short = Val(InStr(TimeTxt.Text, ":"))
+        Dim si As Short = InStr(TimeTxt.Text, ":")
         If (si = 0) Then
             ' Setting Text raises TextChanged again; the nested call finds the colon, so it stops
             ' there.
