@@ -10,18 +10,18 @@ Public Class Form1
 	End Sub
 
     Sub calc()
-        Dim si As Short = InStr(TimeTxt.Text, ":")
-        Dim li As Long
+        Dim ColonPos As Short = InStr(TimeTxt.Text, ":")
+        Dim Sectors As Long
         ' Val stops at the colon, so this reads only the minutes.
         Dim Mins As Short = Val(TimeTxt.Text)
         Dim Secs As Short
         ' Only the two characters after the colon count as seconds; with no colon, Secs stays 0.
-        If si > 0 Then Secs = Val(Mid(TimeTxt.Text, si + 1, 2))
+        If ColonPos > 0 Then Secs = Val(Mid(TimeTxt.Text, ColonPos + 1, 2))
         ' Sectors are frames at 75 per second, e.g. 3:36 with 0 frames gives 75*60*3 + 36*75 =
         ' 16200.
-        li = (75 * 60 * Mins) + (Secs * 75) + Val(FrameTxt.Text)
-        TotalTxt.Text = Str(li)
-        EndTxt.Text = Str(li + Val(StartTxt.Text))
+        Sectors = (75 * 60 * Mins) + (Secs * 75) + Val(FrameTxt.Text)
+        TotalTxt.Text = Str(Sectors)
+        EndTxt.Text = Str(Sectors + Val(StartTxt.Text))
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
@@ -33,8 +33,8 @@ Public Class Form1
     End Sub
 
     Private Sub TimeTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeTxt.TextChanged
-        Dim si As Short = InStr(TimeTxt.Text, ":")
-        If (si = 0) Then
+        Dim ColonPos As Short = InStr(TimeTxt.Text, ":")
+        If (ColonPos = 0) Then
             ' Setting Text raises TextChanged again; the nested call finds the colon, so it stops
             ' there.
             TimeTxt.Text = TimeTxt.Text & ":"
